@@ -1,6 +1,8 @@
 Imports System.IO
 
 Public Class FormDinle
+    Private Declare Function sndSound Lib "winmm.dll" Alias "sndPlaySoundA" (ByVal lpszSoundName As String, ByVal uFlags As Integer) As Integer
+    Dim lSound As Integer
     Dim Command As New OleDb.OleDbCommand
     Dim Connection As New OleDb.OleDbConnection
 

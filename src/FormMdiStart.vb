@@ -5,7 +5,7 @@ Public Class FormMdiStart
     ''' bringing an existing one forward.
     ''' </summary>
     Private Sub ArashdirmaToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ArashdirmaToolStripMenuItem.Click
-        Dim fArasdirma As New FormArasdirma
+        Dim fArasdirma As New FormHeca
         ' MdiParent is set before Show so the form opens inside this window rather than as a
         ' separate window.
         fArasdirma.MdiParent = Me
@@ -42,7 +42,7 @@ Public Class FormMdiStart
     ''' At startup the research screen opens exactly as the Arashdirma menu item does.
     ''' </summary>
     Private Sub FormMdiStart_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Dim fArasdirma As New FormArasdirma
+        Dim fArasdirma As New FormHeca
         fArasdirma.MdiParent = Me
         fArasdirma.Show()
         fArasdirma.Width = Me.Width - 15
