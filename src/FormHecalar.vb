@@ -32,6 +32,7 @@ Public Class FormHecalar
         Me.Width = MdiParent.Width - 12
         'set_initial control for timer set_clear color
         Control = TextBoxHeca
+        TimerSetColor.Start()
 
 
         Dim ConnString As String

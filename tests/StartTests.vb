@@ -19,7 +19,9 @@ Public Class StartTests
             OpenChild(Of FormRecord)(main, main.RecordToolStripMenuItem)
             OpenChild(Of FormQosma)(main, main.QosmaToolStripMenuItem)
             OpenChild(Of FormHeca)(main, main.KelmeDuzetmeToolStripMenuItem)
-            Assert.Equal(5, main.MdiChildren.Length)
+            OpenChild(Of FormHecalar)(main, main.HecalarToolStripMenuItem)
+            OpenChild(Of FormDinle)(main, main.DeToolStripMenuItem)
+            Assert.Equal(7, main.MdiChildren.Length)
 
             main.MdiChildren.OfType(Of FormHeca)().First().AboutToolStripMenuItem.PerformClick()
             Application.DoEvents()

@@ -1,0 +1,92 @@
+Imports System.IO
+Imports Mono.Data.Sqlite
+
+Public Class DatabaseTests
+
+    ''' <summary>Writes the test copy of DataBase.mdb where the forms read it.</summary>
+    Friend Shared Sub WriteDatabase(ParamArray rows As Object())
+        Dim file = Path.Combine(Path.GetDirectoryName(GetType(FormDinle).Assembly.Location), "DataBase.mdb")
+        IO.File.Delete(file)
+        Using connection As New SqliteConnection("Data Source=" & file)
+            connection.Open()
+            Using command As New SqliteCommand("CREATE TABLE TableSes (Heca TEXT, Ses BLOB)", connection)
+                command.ExecuteNonQuery()
+            End Using
+            For i = 0 To rows.Length - 1 Step 2
+                Using command As New SqliteCommand("INSERT INTO TableSes VALUES (?, ?)", connection)
+                    command.Parameters.Add(New SqliteParameter With {.Value = rows(i)})
+                    command.Parameters.Add(New SqliteParameter With {.Value = rows(i + 1)})
+                    command.ExecuteNonQuery()
+                End Using
+            Next
+        End Using
+    End Sub
+
+    Private Shared Function Open(Of T As Form)(ByVal main As FormMdiStart, ByVal item As ToolStripMenuItem) As T
+        main.Show()
+        item.PerformClick()
+        Application.DoEvents()
+        Return main.MdiChildren.OfType(Of T)().Single()
+    End Function
+
+    Private Shared Function Syllables(ByVal f As FormHecalar) As String()
+        Return CType(f.DataGridUnit.DataSource, DataTable).Rows.Cast(Of DataRow)().Select(Function(r) CStr(r("Heca"))).ToArray()
+    End Function
+
+    <Fact>
+    Public Sub HecalarListsAndSearchesTheTable()
+        WriteDatabase("ki", {1}, "tab", {2}, " ", {3})
+        Using main As New FormMdiStart
+            Dim f = Open(Of FormHecalar)(main, main.HecalarToolStripMenuItem)
+            Assert.Equal({"ki", "tab", " "}, Syllables(f))
+
+            f.TextBoxHeca.Text = " tab "
+            f.ButtonSearch.PerformClick()
+            Assert.Equal({"tab"}, Syllables(f))
+            Assert.Equal("انجام شد", f.ErrorProviderAccept.GetError(f.ButtonSearch))
+
+            f.TextBoxHeca.Text = ""
+            f.ButtonSearch.PerformClick()
+            Assert.Equal(3, Syllables(f).Length)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub HecalarButtonsRunTheirStatementsAndShowTheirHints()
+        WriteDatabase("ki", {1})
+        Using main As New FormMdiStart
+            Dim f = Open(Of FormHecalar)(main, main.HecalarToolStripMenuItem)
+
+            f.TextBoxHeca.Text = ""
+            f.ButtonAdd.PerformClick()
+            Assert.Equal("باید تمامی فیلدهای علامت دار را وارد کنید", f.ErrorProviderMe.GetError(f.ButtonAdd))
+
+            f.TextBoxHeca.Text = "sa"
+            f.ButtonAdd.PerformClick()
+            Assert.Contains("1 values", f.ErrorProviderMe.GetError(f.ButtonAdd))
+            Assert.Equal(1, Syllables(f).Length)
+
+            f.ButtonDelete.PerformClick()
+            Assert.Equal("انجام شد", f.ErrorProviderAccept.GetError(f.ButtonDelete))
+            Assert.Equal("", f.ErrorProviderMe.GetError(f.ButtonPrint))
+
+            f.ButtonPrint.PerformClick()
+            Assert.Equal("درست", f.ErrorProviderAccept.GetError(f.ButtonPrint))
+            Assert.Equal("", f.ErrorProviderMe.GetError(f.ButtonPrint))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub DinleConvertsEachSyllableAndFollowsTheWords()
+        WriteDatabase("ki", New Byte() {1, 2})
+        Using main As New FormMdiStart
+            Dim f = Open(Of FormDinle)(main, main.DeToolStripMenuItem)
+            f.TextBoxString.Text = "kitab ev"
+            f.ButtonDinle.PerformClick()
+            Assert.Equal(" کیتاب او ", f.TextBoxEnced.Text)
+            Assert.Equal(1, f.ProgressBar1.Value)
+            Assert.Equal(1, f.ProgressBar1.Maximum)
+        End Using
+    End Sub
+
+End Class
