@@ -135,7 +135,7 @@ Public Class FormDinle
                 Dim Buffer As Byte() = Command.ExecuteScalar
                 ' CreateNew throws if the file already exists, so the stale file is deleted first.
                 Dim stream As New System.IO.FileStream("c:\a.wav", IO.FileMode.CreateNew, IO.FileAccess.Write, IO.FileShare.Write)
-                stream.Write(Buffer, 0, Buffer.Length - 1)
+                stream.Write(Buffer, 0, Buffer.Length)
                 stream.Close()
                 lSound = sndSound(("c:\a.wav"), SoundFlags Or Looped Or Paused)
                 Kill("c:\a.wav")

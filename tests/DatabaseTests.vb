@@ -76,16 +76,39 @@ Public Class DatabaseTests
         End Using
     End Sub
 
-    <Fact>
-    Public Sub DinleConvertsEachSyllableAndFollowsTheWords()
-        WriteDatabase("ki", New Byte() {1, 2})
-        Using main As New FormMdiStart
+    ''' <summary>Runs Dinle on the text and returns the recordings that winmm's stand-in played.</summary>
+    Private Shared Function Played(ByVal main As FormMdiStart, ByVal text As String) As Byte()()
+        Dim folder = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())
+        Directory.CreateDirectory(folder)
+        Environment.SetEnvironmentVariable("TURKSPEAK_SOUND_DIR", folder)
+        Try
             Dim f = Open(Of FormDinle)(main, main.DeToolStripMenuItem)
-            f.TextBoxString.Text = "kitab ev"
+            f.TextBoxString.Text = text
             f.ButtonDinle.PerformClick()
+        Finally
+            Environment.SetEnvironmentVariable("TURKSPEAK_SOUND_DIR", Nothing)
+        End Try
+        Return Enumerable.Range(1, Directory.GetFiles(folder).Length).Select(Function(i) File.ReadAllBytes(Path.Combine(folder, i & ".wav"))).ToArray()
+    End Function
+
+    <Fact>
+    Public Sub DinleConvertsAndPlaysEachSyllableWithAPauseBetweenWords()
+        WriteDatabase("ki", New Byte() {1, 2, 3}, "tab", New Byte() {4, 5}, "ev", New Byte() {6}, " ", New Byte() {0, 9})
+        Using main As New FormMdiStart
+            Dim sounds = Played(main, "kitab ev")
+            Assert.Equal({New Byte() {1, 2, 3}, New Byte() {4, 5}, New Byte() {0, 9}, New Byte() {6}, New Byte() {0, 9}}, sounds)
+            Dim f = main.MdiChildren.OfType(Of FormDinle)().Single()
             Assert.Equal(" کیتاب او ", f.TextBoxEnced.Text)
             Assert.Equal(1, f.ProgressBar1.Value)
             Assert.Equal(1, f.ProgressBar1.Maximum)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub DinleSkipsASyllableThatHasNoRecording()
+        WriteDatabase("tab", New Byte() {4, 5}, " ", New Byte() {0, 9})
+        Using main As New FormMdiStart
+            Assert.Equal({New Byte() {4, 5}, New Byte() {0, 9}}, Played(main, "kitab"))
         End Using
     End Sub
 
