@@ -39,6 +39,7 @@ Public Class DatabaseTests
         Using main As New FormMdiStart
             Dim f = Open(Of FormHecalar)(main, main.HecalarToolStripMenuItem)
             Assert.Equal({"ki", "tab", " "}, Syllables(f))
+            Assert.True(f.TimerSetColor.Enabled)
 
             f.TextBoxHeca.Text = " tab "
             f.ButtonSearch.PerformClick()
@@ -69,6 +70,9 @@ Public Class DatabaseTests
             f.ButtonDelete.PerformClick()
             Assert.Equal("انجام شد", f.ErrorProviderAccept.GetError(f.ButtonDelete))
             Assert.Equal("", f.ErrorProviderMe.GetError(f.ButtonPrint))
+
+            f.ButtonUpdate.PerformClick()
+            Assert.Equal("انجام شد", f.ErrorProviderAccept.GetError(f.ButtonUpdate))
 
             f.ButtonPrint.PerformClick()
             Assert.Equal("درست", f.ErrorProviderAccept.GetError(f.ButtonPrint))
