@@ -69,6 +69,10 @@ Public Class ScreenTests
             f.TextKeleme.Text = "kitab"
             Assert.Equal(" کیتاب " & vbCrLf, f.TextBoxEnced.Text)
             Assert.Equal("--U" & vbCrLf, f.TextBox2.Text)
+
+            ' Enter gives "\n" here; each line keeps its own metre.
+            f.TextKeleme.Text = "aile" & vbLf & "ast kə"
+            Assert.Equal("--U" & vbCrLf & "-UU" & vbCrLf, f.TextBox2.Text)
         End Using
     End Sub
 
