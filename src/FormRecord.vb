@@ -119,7 +119,7 @@ Public Class FormRecord
                 If i = 1 Then
                     d = d + "ا"
                 Else
-                    d = d + "ه "
+                    d = d + "ه"
                 End If
             ElseIf Mid(s, i, 1) = "b" Then
                 d = d + "ب"

@@ -155,7 +155,7 @@ Module ModuleSes
                 If i = 1 Then
                     ebced += "ا"
                 Else
-                    ebced += "ه "
+                    ebced += "ه"
                 End If
             ElseIf Mid(s, i, 1) = "b" Then
                 ebced += "ب"

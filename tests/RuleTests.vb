@@ -38,7 +38,7 @@ Public Class RuleTests
     ' spaces.
     <Theory>
     <InlineData("kitab", " کیتاب ")>
-    <InlineData("aile", " آایله  ")>
+    <InlineData("aile", " آایله ")>
     <InlineData("ast", " آست ")>
     <InlineData("daa", " داآ ")>
     <InlineData("a  b", " آ  ب ")>
@@ -52,7 +52,7 @@ Public Class RuleTests
     <Fact>
     Public Sub QosmaConvertsEachLineWithItsMetre()
         Dim parts = ConvertAll("aile" & vbCrLf & "ast kə").Split("@"c)
-        Assert.Equal(" آایله  " & vbCrLf & "آست ک " & vbCrLf, parts(0))
+        Assert.Equal(" آایله " & vbCrLf & "آست ک " & vbCrLf, parts(0))
         Assert.Equal("--U" & vbCrLf & "-UU" & vbCrLf, parts(1))
     End Sub
 
