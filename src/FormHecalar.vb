@@ -127,7 +127,7 @@ Public Class FormHecalar
         Command.CommandText = "DELETE FROM " & TableName & " "
         ' OLE DB binds "?" placeholders by position, not by name. The "@Ses" name is ignored, and
         ' the order of AddWithValue calls must match the order of the "?" marks.
-        Command.CommandText = Command.CommandText & " where Ses = ?"
+        Command.CommandText = Command.CommandText & " where Heca = ?"
         ' Command is shared by every handler. Parameters must be cleared before reuse, or values
         ' left from an earlier click would bind to this statement's placeholders.
         Command.Parameters.Clear()
@@ -174,17 +174,17 @@ Public Class FormHecalar
             DataGridUnit.DataSource = DataSetUnit.Tables(0)
 
             TimerErrorClear.Enabled = True
-            ErrorProviderMe.SetError(Me.ButtonPrint, "")
+            ErrorProviderMe.SetError(Me.ButtonDelete, "")
             ErrorProviderAccept.SetError(Me.ButtonDelete, "انجام شد")
 
         Catch ex As SqlException
             TimerErrorClear.Enabled = True
-            ErrorProviderMe.SetError(Me.ButtonPrint, ex.Message)
-            ErrorProviderAccept.SetError(Me.ButtonPrint, "")
+            ErrorProviderMe.SetError(Me.ButtonDelete, ex.Message)
+            ErrorProviderAccept.SetError(Me.ButtonDelete, "")
         Catch ex As Exception
             TimerErrorClear.Enabled = True
-            ErrorProviderMe.SetError(Me.ButtonPrint, ex.Message)
-            ErrorProviderAccept.SetError(Me.ButtonPrint, "")
+            ErrorProviderMe.SetError(Me.ButtonDelete, ex.Message)
+            ErrorProviderAccept.SetError(Me.ButtonDelete, "")
 
         End Try
         ' The connection is left open when the handler ends. This is why every handler tests State
@@ -308,13 +308,13 @@ Public Class FormHecalar
         ''''''''''''''''''''''''
         Command.Connection = Connection
         Command.CommandText = "UPDATE " & TableName & "   SET  "
-        Command.CommandText = Command.CommandText & "Ses = ?"
-        Command.CommandText = Command.CommandText & " where Ses = ?"
+        Command.CommandText = Command.CommandText & "Heca = ?"
+        Command.CommandText = Command.CommandText & " where Heca = ?"
         Command.Parameters.Clear()
         ' The first value fills the SET placeholder and the second fills the WHERE placeholder.
         ' Swapping these calls swaps their roles.
         Command.Parameters.AddWithValue("@NewSes", TextBoxHeca.Text)
-        Command.Parameters.AddWithValue("@Ses", TextBoxHeca.Text)
+        Command.Parameters.AddWithValue("@Ses", DataGridUnit(DataGridUnit.CurrentRowIndex, 0))
 
 
         ''''''''''''''''''''''''''''''''
@@ -381,7 +381,7 @@ Public Class FormHecalar
         If (TextBoxHeca.Text <> "") And Mid(Command.CommandText, Len(Command.CommandText) - 5, 6) = "WHERE " Then
             Command.CommandText = Command.CommandText & " Heca =  ?"
             ' Search trims the text and filters on column Heca. Add, Delete and Update use the
-            ' untrimmed text, and Delete and Update match on column Ses.
+            ' untrimmed text.
             Command.Parameters.AddWithValue("@Heca", Trim(TextBoxHeca.Text))
         ElseIf (TextBoxHeca.Text <> "") Then
             Command.CommandText = Command.CommandText & " and Heca =  ?"

@@ -54,7 +54,7 @@ Public Class DatabaseTests
 
     <Fact>
     Public Sub HecalarButtonsRunTheirStatementsAndShowTheirHints()
-        WriteDatabase("ki", {1})
+        WriteDatabase("ki", {1}, "tab", {2})
         Using main As New FormMdiStart
             Dim f = Open(Of FormHecalar)(main, main.HecalarToolStripMenuItem)
 
@@ -65,14 +65,20 @@ Public Class DatabaseTests
             f.TextBoxHeca.Text = "sa"
             f.ButtonAdd.PerformClick()
             Assert.Contains("1 values", f.ErrorProviderMe.GetError(f.ButtonAdd))
-            Assert.Equal(1, Syllables(f).Length)
+            Assert.Equal(2, Syllables(f).Length)
 
-            f.ButtonDelete.PerformClick()
-            Assert.Equal("انجام شد", f.ErrorProviderAccept.GetError(f.ButtonDelete))
-            Assert.Equal("", f.ErrorProviderMe.GetError(f.ButtonPrint))
-
+            ' Update renames the syllable picked in the grid to the text box's.
+            f.DataGridUnit.CurrentRowIndex = 1
+            f.TextBoxHeca.Text = "tap"
             f.ButtonUpdate.PerformClick()
             Assert.Equal("انجام شد", f.ErrorProviderAccept.GetError(f.ButtonUpdate))
+            Assert.Equal({"ki", "tap"}, Syllables(f))
+
+            f.TextBoxHeca.Text = "ki"
+            f.ButtonDelete.PerformClick()
+            Assert.Equal("انجام شد", f.ErrorProviderAccept.GetError(f.ButtonDelete))
+            Assert.Equal("", f.ErrorProviderMe.GetError(f.ButtonDelete))
+            Assert.Equal({"tap"}, Syllables(f))
 
             f.ButtonPrint.PerformClick()
             Assert.Equal("درست", f.ErrorProviderAccept.GetError(f.ButtonPrint))
