@@ -112,10 +112,11 @@ Public Class FormDinle
         Dim Paused As Integer = 0
         Dim Looped As Integer = 0
         Dim SoundFlags As Integer = 0
+        Dim WavFile As String = IO.Path.Combine(IO.Path.GetTempPath(), "a.wav")
         Try
-            If System.IO.File.Exists("c:\a.wav") Then
+            If System.IO.File.Exists(WavFile) Then
                 Try
-                    Kill("c:\a.wav")
+                    Kill(WavFile)
                 Catch ex As Exception
 
                 End Try
@@ -134,11 +135,11 @@ Public Class FormDinle
                 Command.CommandText = "SELECT ses FROM TableSes where Heca=?"
                 Dim Buffer As Byte() = Command.ExecuteScalar
                 ' CreateNew throws if the file already exists, so the stale file is deleted first.
-                Dim stream As New System.IO.FileStream("c:\a.wav", IO.FileMode.CreateNew, IO.FileAccess.Write, IO.FileShare.Write)
+                Dim stream As New System.IO.FileStream(WavFile, IO.FileMode.CreateNew, IO.FileAccess.Write, IO.FileShare.Write)
                 stream.Write(Buffer, 0, Buffer.Length)
                 stream.Close()
-                lSound = sndSound(("c:\a.wav"), SoundFlags Or Looped Or Paused)
-                Kill("c:\a.wav")
+                lSound = sndSound((WavFile), SoundFlags Or Looped Or Paused)
+                Kill(WavFile)
             End If
         Catch err As Exception
         End Try

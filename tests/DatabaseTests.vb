@@ -105,7 +105,11 @@ Public Class DatabaseTests
     Public Sub DinleConvertsAndPlaysEachSyllableWithAPauseBetweenWords()
         WriteDatabase("ki", New Byte() {1, 2, 3}, "tab", New Byte() {4, 5}, "ev", New Byte() {6}, " ", New Byte() {0, 9})
         Using main As New FormMdiStart
+            ' Started in a folder it may not write to, as a drive root is for a normal user.
+            Dim folder = Environment.CurrentDirectory
+            Environment.CurrentDirectory = "/proc"
             Dim sounds = Played(main, "kitab ev")
+            Environment.CurrentDirectory = folder
             Assert.Equal({New Byte() {1, 2, 3}, New Byte() {4, 5}, New Byte() {0, 9}, New Byte() {6}, New Byte() {0, 9}}, sounds)
             Dim f = main.MdiChildren.OfType(Of FormDinle)().Single()
             Assert.Equal(" کیتاب او ", f.TextBoxEnced.Text)
