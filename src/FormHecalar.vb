@@ -424,6 +424,7 @@ Public Class FormHecalar
         ' instead.
         If (ClearPen.Color = Color.Transparent) Then ClearPen.Color = Color.White
         GraphicsParent.DrawRectangle(ClearPen, New Rectangle(Control.Left - 1, Control.Top - 1, Control.Width + 2, Control.Height + 2))
+        GraphicsParent.Dispose()
         Control = TextBoxHeca
     End Sub
 
@@ -474,6 +475,7 @@ Public Class FormHecalar
             SetClear = 0
             GraphicsParent.DrawRectangle(ClearPen, New Rectangle(Control.Left - 1, Control.Top - 1, Control.Width + 2, Control.Height + 2))
         End If
+        GraphicsParent.Dispose()
     End Sub
 
 
@@ -482,6 +484,7 @@ Public Class FormHecalar
         ClearPen.Color = Control.Parent.BackColor
         If (ClearPen.Color = Color.Transparent) Then ClearPen.Color = Color.White
         GraphicsParent.DrawRectangle(ClearPen, New Rectangle(Control.Left - 1, Control.Top - 1, Control.Width + 2, Control.Height + 2))
+        GraphicsParent.Dispose()
         Control = ButtonAdd
 
     End Sub
@@ -490,6 +493,7 @@ Public Class FormHecalar
         ClearPen.Color = Control.Parent.BackColor
         If (ClearPen.Color = Color.Transparent) Then ClearPen.Color = Color.White
         GraphicsParent.DrawRectangle(ClearPen, New Rectangle(Control.Left - 1, Control.Top - 1, Control.Width + 2, Control.Height + 2))
+        GraphicsParent.Dispose()
         Control = ButtonDelete
 
     End Sub
@@ -499,6 +503,7 @@ Public Class FormHecalar
         ClearPen.Color = Control.Parent.BackColor
         If (ClearPen.Color = Color.Transparent) Then ClearPen.Color = Color.White
         GraphicsParent.DrawRectangle(ClearPen, New Rectangle(Control.Left - 1, Control.Top - 1, Control.Width + 2, Control.Height + 2))
+        GraphicsParent.Dispose()
         Control = ButtonExit
 
     End Sub
@@ -507,6 +512,7 @@ Public Class FormHecalar
         ClearPen.Color = Control.Parent.BackColor
         If (ClearPen.Color = Color.Transparent) Then ClearPen.Color = Color.White
         GraphicsParent.DrawRectangle(ClearPen, New Rectangle(Control.Left - 1, Control.Top - 1, Control.Width + 2, Control.Height + 2))
+        GraphicsParent.Dispose()
         Control = ButtonPrint
 
     End Sub
@@ -515,6 +521,7 @@ Public Class FormHecalar
         ClearPen.Color = Control.Parent.BackColor
         If (ClearPen.Color = Color.Transparent) Then ClearPen.Color = Color.White
         GraphicsParent.DrawRectangle(ClearPen, New Rectangle(Control.Left - 1, Control.Top - 1, Control.Width + 2, Control.Height + 2))
+        GraphicsParent.Dispose()
         Control = ButtonRefresh
 
     End Sub
@@ -523,6 +530,7 @@ Public Class FormHecalar
         ClearPen.Color = Control.Parent.BackColor
         If (ClearPen.Color = Color.Transparent) Then ClearPen.Color = Color.White
         GraphicsParent.DrawRectangle(ClearPen, New Rectangle(Control.Left - 1, Control.Top - 1, Control.Width + 2, Control.Height + 2))
+        GraphicsParent.Dispose()
         Control = ButtonSearch
 
     End Sub
@@ -531,6 +539,7 @@ Public Class FormHecalar
         ClearPen.Color = Control.Parent.BackColor
         If (ClearPen.Color = Color.Transparent) Then ClearPen.Color = Color.White
         GraphicsParent.DrawRectangle(ClearPen, New Rectangle(Control.Left - 1, Control.Top - 1, Control.Width + 2, Control.Height + 2))
+        GraphicsParent.Dispose()
         Control = ButtonUpdate
 
     End Sub
@@ -539,6 +548,7 @@ Public Class FormHecalar
         ClearPen.Color = Control.Parent.BackColor
         If (ClearPen.Color = Color.Transparent) Then ClearPen.Color = Color.White
         GraphicsParent.DrawRectangle(ClearPen, New Rectangle(Control.Left - 1, Control.Top - 1, Control.Width + 2, Control.Height + 2))
+        GraphicsParent.Dispose()
         Control = DataGridUnit
 
     End Sub
