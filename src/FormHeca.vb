@@ -68,7 +68,7 @@ Public Class FormHeca
             Dim sr As New IO.StreamReader("TuranDur.txt")
             TextBox1.Text = sr.ReadToEnd
             sr.Close()
-            Shell("c:\windows\system32\notepad.exe " & My.Application.Info.DirectoryPath & "\TuranDur.txt", vbNormalFocus)
+            Shell("c:\windows\system32\notepad.exe " & CurDir() & "\TuranDur.txt", vbNormalFocus)
         Catch ex As Exception
         End Try
     End Sub
