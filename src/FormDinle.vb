@@ -70,31 +70,31 @@ Public Class FormDinle
                 ' two or three letters as a syllable and advances j by the same count.
                 If IsSes(Mid(op(i), j, 1)) And NotIsSes(Mid(op(i), j + 1, 1)) And IsSes(Mid(op(i), j + 2, 1)) = True Then
                     HecaDiyis(Trim(Mid(op(i), j, 1)))
-                    TextBoxEnced.Text = TextBoxEnced.Text & CovertEbced(Trim(Mid(op(i), j, 1)))
+                    TextBoxEnced.Text = TextBoxEnced.Text & ConvertEbced(Trim(Mid(op(i), j, 1)))
                     j += 1
                 ElseIf IsSes(Mid(op(i), j, 1)) And NotIsSes(Mid(op(i), j + 1, 1)) And NotIsSes(Mid(op(i), j + 2, 1)) Then
                     HecaDiyis(Trim(Mid(op(i), j, 2)))
-                    TextBoxEnced.Text = TextBoxEnced.Text & CovertEbced(Trim(Mid(op(i), j, 2)))
+                    TextBoxEnced.Text = TextBoxEnced.Text & ConvertEbced(Trim(Mid(op(i), j, 2)))
                     j += 2
                 ElseIf NotIsSes(Mid(op(i), j, 1)) And IsSes(Mid(op(i), j + 1, 1)) And NotIsSes(Mid(op(i), j + 2, 1)) And IsSes(Mid(op(i), j + 3, 1)) Then
                     HecaDiyis(Trim(Mid(op(i), j, 2)))
-                    TextBoxEnced.Text = TextBoxEnced.Text & CovertEbced(Trim(Mid(op(i), j, 2)))
+                    TextBoxEnced.Text = TextBoxEnced.Text & ConvertEbced(Trim(Mid(op(i), j, 2)))
                     j += 2
                 ElseIf NotIsSes(Mid(op(i), j, 1)) And IsSes(Mid(op(i), j + 1, 1)) And NotIsSes(Mid(op(i), j + 2, 1)) And NotIsSes(Mid(op(i), j + 3, 1)) Then
                     HecaDiyis(Trim(Mid(op(i), j, 3)))
-                    TextBoxEnced.Text = TextBoxEnced.Text & CovertEbced(Trim(Mid(op(i), j, 3)))
+                    TextBoxEnced.Text = TextBoxEnced.Text & ConvertEbced(Trim(Mid(op(i), j, 3)))
                     j += 3
                 ElseIf NotIsSes(Mid(op(i), j, 1)) And IsSes(Mid(op(i), j + 1, 1)) And IsSes(Mid(op(i), j + 2, 1)) Then
                     HecaDiyis(Trim(Mid(op(i), j, 2)))
-                    TextBoxEnced.Text = TextBoxEnced.Text & CovertEbced(Trim(Mid(op(i), j, 2)))
+                    TextBoxEnced.Text = TextBoxEnced.Text & ConvertEbced(Trim(Mid(op(i), j, 2)))
                     j += 2
                 ElseIf IsSes(Mid(op(i), j, 1)) And IsSes(Mid(op(i), j + 1, 1)) = True Then
                     HecaDiyis(Trim(Mid(op(i), j, 1)))
-                    TextBoxEnced.Text = TextBoxEnced.Text & CovertEbced(Trim(Mid(op(i), j, 1)))
+                    TextBoxEnced.Text = TextBoxEnced.Text & ConvertEbced(Trim(Mid(op(i), j, 1)))
                     j += 1
                 Else
                     HecaDiyis(Trim(Mid(op(i), j, 1)))
-                    TextBoxEnced.Text = TextBoxEnced.Text & CovertEbced(Trim(Mid(op(i), j, 1)))
+                    TextBoxEnced.Text = TextBoxEnced.Text & ConvertEbced(Trim(Mid(op(i), j, 1)))
                     j += 1
                 End If
             Loop

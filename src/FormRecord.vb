@@ -30,25 +30,25 @@ Public Class FormRecord
                 ' Vowel, consonant, vowel: the vowel stands alone and the consonant opens the next
                 ' chunk.
                 If IsSes(Mid(s(j), i, 1)) And NotIsSes(Mid(s(j), i + 1, 1)) And IsSes(Mid(s(j), i + 2, 1)) Then
-                    d = d & CovertEbced(Trim(Mid(s(j), i, 1)))
+                    d = d & ConvertEbced(Trim(Mid(s(j), i, 1)))
                     i = i + 1
                 ElseIf IsSes(Mid(s(j), i, 1)) And NotIsSes(Mid(s(j), i + 1, 1)) And NotIsSes(Mid(s(j), i + 2, 1)) Then
-                    d = d & CovertEbced(Trim(Mid(s(j), i, 2)))
+                    d = d & ConvertEbced(Trim(Mid(s(j), i, 2)))
                     i = i + 2
                 ElseIf NotIsSes(Mid(s(j), i, 1)) And IsSes(Mid(s(j), i + 1, 1)) And NotIsSes(Mid(s(j), i + 2, 1)) And IsSes(Mid(s(j), i + 3, 1)) Then
-                    d = d & CovertEbced(Trim(Mid(s(j), i, 2)))
+                    d = d & ConvertEbced(Trim(Mid(s(j), i, 2)))
                     i = i + 2
                 ElseIf NotIsSes(Mid(s(j), i, 1)) And IsSes(Mid(s(j), i + 1, 1)) And NotIsSes(Mid(s(j), i + 2, 1)) And NotIsSes(Mid(s(j), i + 3, 1)) Then
-                    d = d & CovertEbced(Trim(Mid(s(j), i, 3)))
+                    d = d & ConvertEbced(Trim(Mid(s(j), i, 3)))
                     i = i + 3
                 ElseIf NotIsSes(Mid(s(j), i, 1)) And IsSes(Mid(s(j), i + 1, 1)) And IsSes(Mid(s(j), i + 2, 1)) Then
-                    d = d & CovertEbced(Trim(Mid(s(j), i, 2)))
+                    d = d & ConvertEbced(Trim(Mid(s(j), i, 2)))
                     i = i + 2
                 ElseIf IsSes(Mid(s(j), i, 1)) And IsSes(Mid(s(j), i + 1, 1)) Then
-                    d = d & CovertEbced(Trim(Mid(s(j), i, 1)))
+                    d = d & ConvertEbced(Trim(Mid(s(j), i, 1)))
                     i = i + 1
                 Else
-                    d = d & CovertEbced(Trim(Mid(s(j), i, 1)))
+                    d = d & ConvertEbced(Trim(Mid(s(j), i, 1)))
                     i = i + 1
                 End If
             Loop
@@ -60,7 +60,7 @@ Public Class FormRecord
     ''' Maps a chunk letter by letter. A vowel at position 1 uses its initial form and a vowel
     ''' anywhere else its medial form; unlisted characters are copied unchanged.
     ''' </summary>
-    Private Function CovertEbced(ByVal s As String) As String
+    Private Function ConvertEbced(ByVal s As String) As String
         Dim i As Integer
         Dim d As String
         d = ""
@@ -171,7 +171,7 @@ Public Class FormRecord
                 d = d + Mid(s, i, 1)
             End If
         Next i
-        CovertEbced = d
+        ConvertEbced = d
     End Function
     ''' <summary>
     ''' Only the nine listed vowels return True; both the consonant list and the fallback give

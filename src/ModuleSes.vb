@@ -96,7 +96,7 @@ Module ModuleSes
     ''' unchanged. Vowels take a different form when they are the first character of the string
     ''' passed in.
     ''' </summary>
-    Function CovertEbced(ByVal s As String) As String
+    Function ConvertEbced(ByVal s As String) As String
         Dim ebced As String = ""
         s = LCase(s)
         Dim i As Integer
@@ -228,31 +228,31 @@ Module ModuleSes
                     ' Vowel-consonant-vowel: the first vowel is a syllable of its own, so the
                     ' consonant starts the next one.
                     If ModuleSes.IsSes(Mid(Sozler(I), SW, 1)) = True And ModuleSes.NotIsSes(Mid(Sozler(I), SW + 1, 1)) = True And ModuleSes.IsSes(Mid(Sozler(I), SW + 2, 1)) = True Then
-                        Ustring = Ustring & ModuleSes.CovertEbced(Trim(Mid(Sozler(I), SW, 1)))
+                        Ustring = Ustring & ModuleSes.ConvertEbced(Trim(Mid(Sozler(I), SW, 1)))
                         U += ModuleSes.UU(Trim(Mid(Sozler(I), SW, 1)))
                         SW = SW + 1
                     ElseIf ModuleSes.IsSes(Mid(Sozler(I), SW, 1)) = True And ModuleSes.NotIsSes(Mid(Sozler(I), SW + 1, 1)) = True And ModuleSes.NotIsSes(Mid(Sozler(I), SW + 2, 1)) = True Then
-                        Ustring = Ustring & ModuleSes.CovertEbced(Trim(Mid(Sozler(I), SW, 2)))
+                        Ustring = Ustring & ModuleSes.ConvertEbced(Trim(Mid(Sozler(I), SW, 2)))
                         U += ModuleSes.UU(Trim(Mid(Sozler(I), SW, 2)))
                         SW = SW + 2
                     ElseIf ModuleSes.NotIsSes(Mid(Sozler(I), SW, 1)) = True And ModuleSes.IsSes(Mid(Sozler(I), SW + 1, 1)) = True And ModuleSes.NotIsSes(Mid(Sozler(I), SW + 2, 1)) = True And ModuleSes.IsSes(Mid(Sozler(I), SW + 3, 1)) = True Then
-                        Ustring = Ustring & ModuleSes.CovertEbced(Trim(Mid(Sozler(I), SW, 2)))
+                        Ustring = Ustring & ModuleSes.ConvertEbced(Trim(Mid(Sozler(I), SW, 2)))
                         U += ModuleSes.UU(Trim(Mid(Sozler(I), SW, 2)))
                         SW = SW + 2
                     ElseIf ModuleSes.NotIsSes(Mid(Sozler(I), SW, 1)) = True And ModuleSes.IsSes(Mid(Sozler(I), SW + 1, 1)) = True And ModuleSes.NotIsSes(Mid(Sozler(I), SW + 2, 1)) = True And ModuleSes.NotIsSes(Mid(Sozler(I), SW + 3, 1)) = True Then
-                        Ustring = Ustring & ModuleSes.CovertEbced(Trim(Mid(Sozler(I), SW, 3)))
+                        Ustring = Ustring & ModuleSes.ConvertEbced(Trim(Mid(Sozler(I), SW, 3)))
                         U += ModuleSes.UU(Trim(Mid(Sozler(I), SW, 3)))
                         SW = SW + 3
                     ElseIf ModuleSes.NotIsSes(Mid(Sozler(I), SW, 1)) = True And ModuleSes.IsSes(Mid(Sozler(I), SW + 1, 1)) = True And ModuleSes.IsSes(Mid(Sozler(I), SW + 2, 1)) = True Then
-                        Ustring = Ustring & ModuleSes.CovertEbced(Trim(Mid(Sozler(I), SW, 2)))
+                        Ustring = Ustring & ModuleSes.ConvertEbced(Trim(Mid(Sozler(I), SW, 2)))
                         U += ModuleSes.UU(Trim(Mid(Sozler(I), SW, 2)))
                         SW = SW + 2
                     ElseIf ModuleSes.IsSes(Mid(Sozler(I), SW, 1)) = True And ModuleSes.IsSes(Mid(Sozler(I), SW + 1, 1)) = True Then
-                        Ustring = Ustring & ModuleSes.CovertEbced(Trim(Mid(Sozler(I), SW, 1)))
+                        Ustring = Ustring & ModuleSes.ConvertEbced(Trim(Mid(Sozler(I), SW, 1)))
                         U += ModuleSes.UU(Trim(Mid(Sozler(I), SW, 1)))
                         SW = SW + 1
                     Else
-                        Ustring = Ustring & ModuleSes.CovertEbced(Trim(Mid(Sozler(I), SW, 1)))
+                        Ustring = Ustring & ModuleSes.ConvertEbced(Trim(Mid(Sozler(I), SW, 1)))
                         U += ModuleSes.UU(Trim(Mid(Sozler(I), SW, 1)))
                         SW = SW + 1
                     End If

@@ -27,10 +27,10 @@ Public Class RuleTests
 
     <Fact>
     Public Sub VowelsTakeTheirInitialFormOnlyAtTheStartOfAChunk()
-        Assert.Equal("آا", CovertEbced("aa"))
-        Assert.Equal("ٳ", CovertEbced("əə"))
-        Assert.Equal("اؤؤ", CovertEbced("üü"))
-        Assert.Equal("شغچ1", CovertEbced("ŞĞÇ1"))
+        Assert.Equal("آا", ConvertEbced("aa"))
+        Assert.Equal("ٳ", ConvertEbced("əə"))
+        Assert.Equal("اؤؤ", ConvertEbced("üü"))
+        Assert.Equal("شغچ1", ConvertEbced("ŞĞÇ1"))
     End Sub
 
     ' Each word takes other branches of the syllable split: consonant-vowel-consonant-vowel,
