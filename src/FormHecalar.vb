@@ -1,13 +1,13 @@
-Imports system.Data
+Imports System.Data
 Imports System.Data.SqlClient
 Imports System.Data.OleDb
 
 Public Class FormHecalar
 
 
-    Dim Command As New oledb.oledbCommand
-    Dim Connection As New oledb.OleDbConnection
-    Dim DataAdapter As New oledb.oleDbDataAdapter
+    Dim Command As New OleDb.OleDbCommand
+    Dim Connection As New OleDb.OleDbConnection
+    Dim DataAdapter As New OleDb.OleDbDataAdapter
     Dim DataSetUnit As New DataSet
     Dim TableName As String
     Dim SetClear As Integer = 0
@@ -20,9 +20,9 @@ Public Class FormHecalar
     Private ClearPen As New System.Drawing.Pen(Color.CornflowerBlue, 4)
 
 
-    Private Sub FormDistance_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub FormHecalar_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         '''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''
-        'set frmMaster form location to top left of MDI and Set size 
+        'set form location to top left of MDI and Set size 
         '''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''
         Me.Top = 0
         Me.Left = 0
@@ -414,7 +414,7 @@ Public Class FormHecalar
 
     End Sub
 
-    Private Sub TextBoxSes_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBoxHeca.GotFocus
+    Private Sub TextBoxHeca_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBoxHeca.GotFocus
         ' This erases the frame around the previously focused control by redrawing it in the
         ' parent's back colour, then records the new control. The order matters: recording first
         ' would erase around the new control and leave the old frame on screen.
@@ -428,7 +428,7 @@ Public Class FormHecalar
         Control = TextBoxHeca
     End Sub
 
-    Private Sub TextBoxSes_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBoxHeca.TextChanged
+    Private Sub TextBoxHeca_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBoxHeca.TextChanged
         ' The same rule runs on every keystroke and again on Validated, so the text box hint
         ' always reflects the current text.
         If (TextBoxHeca.Text <> "") Then
@@ -442,7 +442,7 @@ Public Class FormHecalar
     End Sub
 
 
-    Private Sub TextBoxSes_Validated(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBoxHeca.Validated
+    Private Sub TextBoxHeca_Validated(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBoxHeca.Validated
         If (TextBoxHeca.Text <> "") Then
             ErrorProviderMe.SetError(Me.TextBoxHeca, "")
             ErrorProviderAccept.SetError(Me.TextBoxHeca, "درست")
