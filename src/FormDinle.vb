@@ -52,8 +52,6 @@ Public Class FormDinle
     Dim dur As Integer
     Private Sub ButtonDinle_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonDinle.Click
         Dim i As Short = 0
-        Dim iteration As Integer = 0
-        Dim lSound As Integer = 0
         dur = 0
         TextBoxEnced.Text = " "
         ' Splitting on a single space means consecutive spaces give empty words. Those run no
@@ -138,12 +136,12 @@ Public Class FormDinle
                 Dim stream As New System.IO.FileStream(WavFile, IO.FileMode.CreateNew, IO.FileAccess.Write, IO.FileShare.Write)
                 stream.Write(Buffer, 0, Buffer.Length)
                 stream.Close()
-                lSound = sndSound((WavFile), SoundFlags Or Looped Or Paused)
+                lSound = sndSound(WavFile, SoundFlags Or Looped Or Paused)
                 Kill(WavFile)
             End If
         Catch err As Exception
         End Try
-        ' The connection is closed after every syllable and reopened on the next call at 340.
+        ' The connection is closed after every syllable and reopened on the next call.
         Connection.Close()
 
     End Sub

@@ -218,8 +218,6 @@ Public Class FormHeca
     End Sub
 
     Private Sub AboutToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AboutToolStripMenuItem.Click
-        Dim fa As New FormAbout
-
         FormAbout.Show()
     End Sub
 End Class

@@ -336,7 +336,6 @@ Module ModuleSes
             s = "ə"
         End If
 
-        s = s
         Return s
     End Function
     ''' <summary>
@@ -393,7 +392,6 @@ Module ModuleSes
             s = "ğ"
         End If
 
-        s = s
         Return s
 
     End Function
