@@ -125,13 +125,13 @@ Public Class FormHecalar
         ''''''''''''''''''''''''
         Command.Connection = Connection
         Command.CommandText = "DELETE FROM " & TableName & " "
-        ' OLE DB binds "?" placeholders by position, not by name. The "@Ses" name is ignored, and
+        ' OLE DB binds "?" placeholders by position, not by name. The "@Heca" name is ignored, and
         ' the order of AddWithValue calls must match the order of the "?" marks.
         Command.CommandText = Command.CommandText & " where Heca = ?"
         ' Command is shared by every handler. Parameters must be cleared before reuse, or values
         ' left from an earlier click would bind to this statement's placeholders.
         Command.Parameters.Clear()
-        Command.Parameters.AddWithValue("@Ses", TextBoxHeca.Text)
+        Command.Parameters.AddWithValue("@Heca", TextBoxHeca.Text)
 
         ''''''''''''''''''''''''''''''''
         ' issue the command
@@ -313,8 +313,8 @@ Public Class FormHecalar
         Command.Parameters.Clear()
         ' The first value fills the SET placeholder and the second fills the WHERE placeholder.
         ' Swapping these calls swaps their roles.
-        Command.Parameters.AddWithValue("@NewSes", TextBoxHeca.Text)
-        Command.Parameters.AddWithValue("@Ses", DataGridUnit(DataGridUnit.CurrentRowIndex, 0))
+        Command.Parameters.AddWithValue("@NewHeca", TextBoxHeca.Text)
+        Command.Parameters.AddWithValue("@Heca", DataGridUnit(DataGridUnit.CurrentRowIndex, 0))
 
 
         ''''''''''''''''''''''''''''''''
